@@ -18,7 +18,6 @@ Public Class CheckNew
     ''' and "2" when the download fails or the file holds no version.
     ''' </summary>
     Public Sub Check()
-        Consequence = "2"
         Try
             Using Client As New Net.WebClient()
                 Client.DownloadFile(Url, FilePath)

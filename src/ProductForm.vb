@@ -21,8 +21,8 @@ Public Class ProductForm
     End Sub
 
     ''' <summary>
-    ''' Form1 is only hidden while this form is open, so closing this form must show it again, or
-    ''' the program would go on running with no window.
+    ''' Form1 is only hidden while this form is open, so when the user closes this form Form1 must
+    ''' be shown again, or the program would go on running with no window.
     ''' </summary>
     Private Sub ProductForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If e.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then Form1.Show()
