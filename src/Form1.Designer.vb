@@ -555,6 +555,7 @@ Partial Class Form1
         Me.推荐杀软.Controls.Add(Me.TabPage5)
         Me.推荐杀软.Controls.Add(Me.TabPage6)
         Me.推荐杀软.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.推荐杀软.ImageList = Me.ImageList1
         Me.推荐杀软.Location = New System.Drawing.Point(-1, 48)
         Me.推荐杀软.Name = "推荐杀软"
         Me.推荐杀软.SelectedIndex = 0
@@ -1008,6 +1009,9 @@ Partial Class Form1
         Me.ImageList1.ColorDepth = System.Windows.Forms.ColorDepth.Depth8Bit
         Me.ImageList1.ImageSize = New System.Drawing.Size(16, 16)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
+        ' Blank placeholders for the tab icons: the wrench by its key, the rest by index
+        Me.ImageList1.Images.Add("111Wrench.png", New System.Drawing.Bitmap(16, 16))
+        Me.ImageList1.Images.AddStrip(New System.Drawing.Bitmap(48, 16))
         '
         'PictureBox3
         '
