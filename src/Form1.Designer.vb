@@ -64,7 +64,7 @@ Partial Class Form1
         Me.PictureBox25 = New System.Windows.Forms.PictureBox()
         Me.推荐杀软 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
-        Me.ButtonHelp = New System.Windows.Forms.Button()
+        Me.ButtonCheckUpdate = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button21 = New System.Windows.Forms.Button()
@@ -564,7 +564,7 @@ Partial Class Form1
         '
         'TabPage1
         '
-        Me.TabPage1.Controls.Add(Me.ButtonHelp)
+        Me.TabPage1.Controls.Add(Me.ButtonCheckUpdate)
         Me.TabPage1.Controls.Add(Me.Button3)
         Me.TabPage1.Controls.Add(Me.Button2)
         Me.TabPage1.Controls.Add(Me.Button21)
@@ -580,21 +580,21 @@ Partial Class Form1
         Me.TabPage1.ToolTipText = "不知道该下什么杀软？来看看我们推荐的吧~"
         Me.TabPage1.UseVisualStyleBackColor = True
         '
-        'ButtonHelp
+        'ButtonCheckUpdate
         '
-        Me.ButtonHelp.BackColor = System.Drawing.Color.Orange
-        Me.ButtonHelp.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonHelp.Font = New System.Drawing.Font("微软雅黑", 10.0!)
-        Me.ButtonHelp.ForeColor = System.Drawing.Color.White
-        Me.ButtonHelp.Image = CType(resources.GetObject("ButtonHelp.Image"), System.Drawing.Image)
-        Me.ButtonHelp.ImageAlign = System.Drawing.ContentAlignment.BottomRight
-        Me.ButtonHelp.Location = New System.Drawing.Point(9, 356)
-        Me.ButtonHelp.Name = "ButtonHelp"
-        Me.ButtonHelp.Size = New System.Drawing.Size(143, 57)
-        Me.ButtonHelp.TabIndex = 15
-        Me.ButtonHelp.Text = "检查更新"
-        Me.ButtonHelp.TextAlign = System.Drawing.ContentAlignment.TopLeft
-        Me.ButtonHelp.UseVisualStyleBackColor = False
+        Me.ButtonCheckUpdate.BackColor = System.Drawing.Color.Orange
+        Me.ButtonCheckUpdate.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonCheckUpdate.Font = New System.Drawing.Font("微软雅黑", 10.0!)
+        Me.ButtonCheckUpdate.ForeColor = System.Drawing.Color.White
+        Me.ButtonCheckUpdate.Image = CType(resources.GetObject("ButtonCheckUpdate.Image"), System.Drawing.Image)
+        Me.ButtonCheckUpdate.ImageAlign = System.Drawing.ContentAlignment.BottomRight
+        Me.ButtonCheckUpdate.Location = New System.Drawing.Point(9, 356)
+        Me.ButtonCheckUpdate.Name = "ButtonCheckUpdate"
+        Me.ButtonCheckUpdate.Size = New System.Drawing.Size(143, 57)
+        Me.ButtonCheckUpdate.TabIndex = 15
+        Me.ButtonCheckUpdate.Text = "检查更新"
+        Me.ButtonCheckUpdate.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.ButtonCheckUpdate.UseVisualStyleBackColor = False
         '
         'Button3
         '
@@ -1137,7 +1137,7 @@ Partial Class Form1
     Friend WithEvents Button21 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents ButtonHelp As System.Windows.Forms.Button
+    Friend WithEvents ButtonCheckUpdate As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button

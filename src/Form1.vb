@@ -121,7 +121,7 @@ Public Class Form1
     ''' main window appears.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' The same URL and name are used again in ButtonHelp_Click. Change both together.
+        ' The same URL and name are used again in ButtonCheckUpdate_Click. Change both together.
         Dim NewCheck As New CheckNew("http://update.example/CheckNew.txt", "CheckNew")
         NewCheck.Check()
         Dim Result As String = NewCheck.GetCheckConsequence
@@ -161,7 +161,7 @@ Public Class Form1
         Form6.Show()
     End Sub
 
-    Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
+    Private Sub ButtonCheckUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCheckUpdate.Click
         Dim NewCheck As New CheckNew("http://update.example/CheckNew.txt", "CheckNew")
         NewCheck.Check()
         Dim Result As String = NewCheck.GetCheckConsequence
