@@ -30,9 +30,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub MainFormOpensWithItsSixTabs()
-        Dim Tabs As Windows.Forms.TabControl = App.Forms.Form1.推荐杀软
         Assert.True(App.Forms.Form1.Visible)
-        Assert.Equal({"推荐杀软", "国外杀软", "国内杀软", "急救箱", "安全工具", "防火墙/HIPS"}, Tabs.TabPages.Cast(Of Windows.Forms.TabPage).Select(Function(Page) Page.Text))
+        Assert.Equal({"推荐杀软", "国外杀软", "国内杀软", "急救箱", "安全工具", "防火墙/HIPS"}, App.Forms.Form1.推荐杀软.TabPages.Cast(Of Windows.Forms.TabPage).Select(Function(Page) Page.Text))
     End Sub
 
     <Fact>
